@@ -1,0 +1,402 @@
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Native pattern routines. Each one draws into the device context passed as hdc, over an area
+    ''' of the given width and hight.
+    ''' </summary>
+    Public Declare Sub Ramp Lib "\cms.dll" (ByVal hdc As Integer, ByVal width As Integer, ByVal hight As Integer, ByVal startIRE As Integer, ByVal endIRE As Integer)
+    Public Declare Sub GammaCk Lib "\cms.dll" (ByVal hdc As Integer, ByVal width As Integer, ByVal hight As Integer, ByVal gamlv As Integer, ByVal sq As Integer, ByVal lv1 As Integer, ByVal lv2 As Integer)
+    Public Declare Sub GammaCk2 Lib "\cms.dll" (ByVal hdc As Integer, ByVal width As Integer, ByVal hight As Integer, ByVal gamlv As Integer)
+    ''' <summary>
+    ''' Takes four frequency, offset and gain groups, one for each burst.
+    ''' </summary>
+    Public Declare Sub MultiBurst Lib "\cms.dll" (ByVal hdc As Integer, ByVal width As Integer, ByVal hight As Integer, ByVal dotclk As Double, ByVal freq1 As Double, ByVal freq2 As Double, ByVal freq3 As Double, ByVal freq4 As Double, ByVal ofset1 As Integer, ByVal ofset2 As Integer, ByVal ofset3 As Integer, ByVal ofset4 As Integer, ByVal gain1 As Integer, ByVal gain2 As Integer, ByVal gain3 As Integer, ByVal gain4 As Integer)
+    Public Declare Sub Czp Lib "\cms.dll" (ByVal hdc As Integer, ByVal width As Integer, ByVal hight As Integer)
+
+    'Windows フォーム デザイナーで必要です。
+
+    Private Sub GammaAdjustToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Form9.Show()
+
+    End Sub
+
+    Private Sub BiasCheckerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BiasCheckerToolStripMenuItem.Click
+        ' The pattern is chosen only by this name string passed to TpDrow, so the string must stay
+        ' in step with the names TpDrow checks.
+        TpDrow("WbBiasCk")
+    End Sub
+
+
+    Private Sub GainCheckerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GainCheckerToolStripMenuItem.Click
+        TpDrow("WbGainCk")
+
+    End Sub
+
+    Private Sub FullCheckerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FullCheckerToolStripMenuItem.Click
+        TpDrow("WbFullCk")
+    End Sub
+
+    Private Sub WhiteBToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Form10.Show()
+
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+
+        ' Opens the same window as RemoteControlToolStripMenuItem1.
+        Form11.Show()
+    End Sub
+
+    Private Sub RemoteControlToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoteControlToolStripMenuItem1.Click
+        Form11.Show()
+    End Sub
+
+    Private Sub SharpnessCheckerパターン不明ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        TpDrow("MultiBurst")
+    End Sub
+
+    Private Sub DetailAdjustToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Form20.Show()
+    End Sub
+
+    Private Sub OnToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OnToolStripMenuItem1.Click
+        ' The On and Off items of each pair are always set opposite to each other. The second
+        ' argument of WriteInit picks the setting: &HF for this pair, &H13 and &H11 for the
+        ' others.
+        OnToolStripMenuItem1.Checked = True
+        OffToolStripMenuItem1.Checked = False
+        WriteInit("On", &HF)
+    End Sub
+
+    Private Sub OffToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OffToolStripMenuItem1.Click
+        OnToolStripMenuItem1.Checked = False
+        OffToolStripMenuItem1.Checked = True
+        WriteInit("Off", &HF)
+    End Sub
+
+    Private Sub StartStandardCalibrationToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Form14.Show()
+
+    End Sub
+
+    Private Sub AdvancedColorSpaceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Form15.Show()
+    End Sub
+
+    Private Sub AdvancedColorCorrectionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Form17.Show()
+    End Sub
+
+    Private Sub MeasurementPointScorpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MeasurementPointScorpToolStripMenuItem.Click
+        Form18.Show()
+    End Sub
+
+    Private Sub DynamicRangeCheckToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Form5.Show()
+    End Sub
+
+    Private Sub ContrastBrightnessAdjustToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Form8.Show()
+    End Sub
+
+
+    Private Sub SuperResolutionAndSharpnessAdjustToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Form20.Show()
+    End Sub
+
+    Private Sub AdvancedWhiteBalanceAdjustToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Form12.Show()
+    End Sub
+    ''' <summary>
+    ''' Clears demo mode before the status query, so the query runs with demo mode off; the gray box
+    ''' marks the state as not known until the query updates it.
+    ''' </summary>
+    Public Sub ReconnectToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles ReconnectToolStripMenuItem.Click '再接続
+        demoMode = False
+        TextBox1.BackColor = Color.Gray
+        getDeviceStatus()
+
+    End Sub
+
+    Private Sub StartAdvancedCalibrationToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Form19.Show()
+    End Sub
+    Sub advGamAdjShow()
+
+        ' Places the two windows side by side before showing them. Form6 starts at the main
+        ' window's top-left corner and Form16 starts at its right edge. For example, with the main
+        ' window at (100, 50) and Form6 400 wide, Form16 goes to (500, 50).
+        Form6.Location = New System.Drawing.Point(Location.X, Location.Y)
+        Form16.Location = New System.Drawing.Point(Form6.Location.X + Form6.Width, Form6.Location.Y)
+        Form6.Show()
+        Form16.Show()
+
+    End Sub
+    Private Sub AdvancedGammaAdjustToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        advGamAdjShow()
+
+    End Sub
+
+    Private Sub ColorSpaseAdjustToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Form15.Show()
+    End Sub
+
+    Private Sub AdvancedPanelAlignmentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AdvancedPanelAlignmentToolStripMenuItem.Click
+        Form22.Show()
+    End Sub
+
+    Private Sub XOldSuperResAndSharpnessAdjustToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Form13.Show()
+    End Sub
+
+
+    Private Sub Checker1ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Checker1ToolStripMenuItem1.Click
+        TpDrow("GammaCk")
+
+    End Sub
+
+    Private Sub Checker2ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Checker2ToolStripMenuItem1.Click
+        TpDrow("GammaCk2")
+    End Sub
+
+    Private Sub SetInitialSettingOfCalibrationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetInitialSettingOfCalibrationToolStripMenuItem.Click
+        Form21.Show()
+
+    End Sub
+
+    Private Sub PCDynamicRangeCheckToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PCDynamicRangeCheckToolStripMenuItem.Click
+        ' Several items open the same default form instance (Form5, Form8, Form9, Form10, Form12,
+        ' Form13, Form15, Form20). A change to how one of these windows is opened has to be
+        ' repeated for every item that opens it.
+        Form5.Show()
+    End Sub
+
+    Private Sub ContrastAndBrightnessAdjustmentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContrastAndBrightnessAdjustmentToolStripMenuItem.Click
+        Form8.Show()
+    End Sub
+
+    Private Sub WhiteBalanceAdjustmentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WhiteBalanceAdjustmentToolStripMenuItem.Click
+        Form10.Show()
+
+    End Sub
+
+    Private Sub AdvancedWhiteBalanceAdjustmentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AdvancedWhiteBalanceAdjustmentToolStripMenuItem.Click
+        Form12.Show()
+
+    End Sub
+
+    Private Sub SuperResolutionAdjustmentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SuperResolutionAdjustmentToolStripMenuItem.Click
+        Form20.Show()
+
+    End Sub
+
+
+    Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
+        TpDrow("Ramp")
+    End Sub
+
+    Private Sub ToolStripMenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem6.Click
+        ' The range is part of the pattern name; the Ramp routine itself takes startIRE and
+        ' endIRE.
+        TpDrow("Ramp0-50")
+    End Sub
+
+    Private Sub ToolStripMenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem7.Click
+        TpDrow("Ramp50-100")
+    End Sub
+
+    Private Sub XSecretGammaAdjustToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XSecretGammaAdjustToolStripMenuItem.Click
+        Form9.Show()
+    End Sub
+
+    Private Sub XSecretSuperResAndSharpnessAdjustToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XSecretSuperResAndSharpnessAdjustToolStripMenuItem.Click
+        Form13.Show()
+    End Sub
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    Private Sub CZPToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CZPToolStripMenuItem.Click
+        TpDrow("Czp")
+    End Sub
+
+    Private Sub OnToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        OnToolStripMenuItem2.Checked = True
+        OffToolStripMenuItem2.Checked = False
+        ' Same pairing as above, for setting &H13.
+        WriteInit("On", &H13)
+    End Sub
+
+    Private Sub OffToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        OnToolStripMenuItem2.Checked = False
+        OffToolStripMenuItem2.Checked = True
+        WriteInit("Off", &H13)
+    End Sub
+
+    Private Sub OnToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        OnToolStripMenuItem3.Checked = True
+        OffToolStripMenuItem3.Checked = False
+        ' Same pairing as above, for setting &H11.
+        WriteInit("On", &H11)
+    End Sub
+
+    Private Sub OffToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        OnToolStripMenuItem3.Checked = False
+        OffToolStripMenuItem3.Checked = True
+        WriteInit("Off", &H11)
+    End Sub
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
+
+        ' The branch depends on ob_flag, not on the box's state. ob_flag is set before the loop
+        ' starts, so when the box is unchecked while waiting, this handler runs again, takes the
+        ' Else branch and lets the outer loop end.
+        If ob_flag = False Then
+            CheckBox1.Checked = True
+            CheckBox1.BackColor = Color.Green
+            ob_flag = True
+            WaitNoProg(100)
+            ' Polls the device every 5000 ms for as long as the box stays checked. The loop only
+            ' ends if CheckBox1 becomes unchecked during one of the waits, so this handler does
+            ' not return while polling is on.
+            Do Until CheckBox1.Checked = False
+
+                getDeviceStatus()
+                WaitNoProg(5000)
+
+            Loop
+
+        Else
+
+            ' Clears the flag and the box together, so the next check starts a new polling loop.
+            CheckBox1.Checked = False
+            CheckBox1.BackColor = Color.Gray
+            ob_flag = False
+        End If
+    End Sub
+
+    Private Sub DealerInformationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DealerInformationToolStripMenuItem.Click
+
+        Form23.Show()
+    End Sub
+
+    Private Sub ComboBox38_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        ' The group box caption is passed as the setting name, so renaming a caption changes the
+        ' command that is sent. SelectedIndexChanged also fires when the index is set in code, and
+        ' that sends a command as well.
+        SDCPsendPJ(getSDCPcmd(GroupBox31.Text, ComboBox38.Text))
+    End Sub
+
+    Private Sub ComboBox39_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        SDCPsendPJ(getSDCPcmd(GroupBox32.Text, ComboBox39.Text))
+    End Sub
+
+    Private Sub ComboBox40_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        SDCPsendPJ(getSDCPcmd(GroupBox33.Text, ComboBox40.Text))
+    End Sub
+
+    Private Sub ComboBox25_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        SDCPsendPJ(getSDCPcmd(GroupBox28.Text, ComboBox25.Text))
+    End Sub
+
+    Private Sub ComboBox42_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        SDCPsendPJ(getSDCPcmd(GroupBox34.Text, ComboBox42.Text))
+
+    End Sub
+
+    Private Sub ComboBox43_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        SDCPsendPJ(getSDCPcmd(GroupBox37.Text, ComboBox43.Text))
+    End Sub
+
+
+    Private Sub ComboBox45_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        SDCPsendPJ(getSDCPcmd(GroupBox39.Text, ComboBox45.Text))
+    End Sub
+
+    Private Sub ComboBox44_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        SDCPsendPJ(getSDCPcmd(GroupBox38.Text, ComboBox44.Text))
+    End Sub
+
+    Private Sub ComboBox29_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        ' This setting is named by a label caption instead of a group box caption, so the same
+        ' renaming rule applies to Label41.
+        SDCPsendPJ(getSDCPcmd(Label41.Text, ComboBox29.Text))
+    End Sub
+
+    Private Sub ComboBox28_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        ' Named by Label40's caption.
+        SDCPsendPJ(getSDCPcmd(Label40.Text, ComboBox28.Text))
+    End Sub
+
+    Private Sub ComboBox26_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        SDCPsendPJ(getSDCPcmd(GroupBox30.Text, ComboBox26.Text))
+    End Sub
+
+    Private Sub ComboBox27_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        SDCPsendPJ(getSDCPcmd(GroupBox40.Text, ComboBox27.Text))
+    End Sub
+
+    Private Sub ComboBox41_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        SDCPsendPJ(getSDCPcmd(GroupBox41.Text, ComboBox41.Text))
+    End Sub
+
+    Private Sub ComboBox46_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        SDCPsendPJ(getSDCPcmd(GroupBox42.Text, ComboBox46.Text))
+    End Sub
+
+    Private Sub ComboBox48_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+
+        SDCPsendPJ(getSDCPcmd(GroupBox44.Text, ComboBox48.Text))
+    End Sub
+
+
+    Private Sub TrackBar22_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        TrackBar22_Changed()
+
+    End Sub
+    ''' <summary>
+    ''' Shared by the trackbar handler. The text box shows the plain value, while the command gets
+    ''' cHex of the same value. Every Scroll event sends one command, so dragging the bar sends one
+    ''' command per step.
+    ''' </summary>
+    Private Sub TrackBar22_Changed()
+
+        TextBox23.Text = TrackBar22.Value
+        SDCPsendPJ(getSDCPcmd(GroupBox43.Text, cHex(TrackBar22.Value)))
+
+    End Sub
+
+    'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            ' components is only created when the designer adds components, so it can be Nothing
+            ' here.
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            ' Runs in Finally, so the base form is disposed even if disposing the components
+            ' throws.
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+End Class
