@@ -37,6 +37,8 @@ Partial Public Class Form1
             ' for either throws here, before any name is added.
             VPLName = sdcpGetData2.Substring(0, 26)
             SNEName = sdcpGetData2.Substring(0, 29)
+            ' One pass for each name byte of the reply.
+            modelNum = (sdcpGetData2.Length + 1) \ 3 - 1
 
             ' Branches are tested in order and the first match wins. The string compare is exact,
             ' and with the default Option Compare Binary it is case-sensitive, so the hex digits

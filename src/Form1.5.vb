@@ -1,18 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Native pattern routines. Each one draws into the device context passed as hdc, over an area
-    ''' of the given width and hight.
-    ''' </summary>
-    Public Declare Sub Ramp Lib "\cms.dll" (ByVal hdc As Integer, ByVal width As Integer, ByVal hight As Integer, ByVal startIRE As Integer, ByVal endIRE As Integer)
-    Public Declare Sub GammaCk Lib "\cms.dll" (ByVal hdc As Integer, ByVal width As Integer, ByVal hight As Integer, ByVal gamlv As Integer, ByVal sq As Integer, ByVal lv1 As Integer, ByVal lv2 As Integer)
-    Public Declare Sub GammaCk2 Lib "\cms.dll" (ByVal hdc As Integer, ByVal width As Integer, ByVal hight As Integer, ByVal gamlv As Integer)
-    ''' <summary>
-    ''' Takes four frequency, offset and gain groups, one for each burst.
-    ''' </summary>
-    Public Declare Sub MultiBurst Lib "\cms.dll" (ByVal hdc As Integer, ByVal width As Integer, ByVal hight As Integer, ByVal dotclk As Double, ByVal freq1 As Double, ByVal freq2 As Double, ByVal freq3 As Double, ByVal freq4 As Double, ByVal ofset1 As Integer, ByVal ofset2 As Integer, ByVal ofset3 As Integer, ByVal ofset4 As Integer, ByVal gain1 As Integer, ByVal gain2 As Integer, ByVal gain3 As Integer, ByVal gain4 As Integer)
-    Public Declare Sub Czp Lib "\cms.dll" (ByVal hdc As Integer, ByVal width As Integer, ByVal hight As Integer)
 
     'Windows フォーム デザイナーで必要です。
 
@@ -58,7 +46,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub DetailAdjustToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Form20.Show()
+        Form13.Show()
     End Sub
 
     Private Sub OnToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OnToolStripMenuItem1.Click
@@ -103,7 +91,7 @@ Partial Public Class Form1
 
 
     Private Sub SuperResolutionAndSharpnessAdjustToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Form20.Show()
+        Form13.Show()
     End Sub
 
     Private Sub AdvancedWhiteBalanceAdjustToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -189,7 +177,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub SuperResolutionAdjustmentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SuperResolutionAdjustmentToolStripMenuItem.Click
-        Form20.Show()
+        Form13.Show()
 
     End Sub
 

@@ -258,7 +258,7 @@ Partial Class Form22
         Dim return_msg_temp1 As String
         Try
             If DecV >= 0 Then
-                Dim msg_temp As String = DecToHex(CStr(DecV))
+                Dim msg_temp As String = Form6.DecToHex(CStr(DecV))
                 return_msg_temp1 = msg_temp.Substring(3, 2)
             Else
                 ' Convert.ToString on an Integer in base 16 gives eight lowercase digits in two's
