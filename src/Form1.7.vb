@@ -8,7 +8,7 @@ Partial Public Class Form1
     ''' and their values at the odd ones (1 IP address, 13 test pattern resolution, 15 Use PC Test
     ''' Pattern, 17 Private IP Address Lock, 19 Multi Activate).
     ''' </summary>
-    Public Shared SettingFile As String = IO.Path.Combine(My.Application.Info.DirectoryPath, "Setting.txt")
+    Public Shared SettingFile As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Setting.txt")
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         stCurrentDir = IO.Directory.GetCurrentDirectory()
@@ -246,7 +246,7 @@ Partial Public Class Form1
     ''' Puts sample photo "sp1".."sp4" (Photos\sp1.png ..) into the pattern window.
     ''' </summary>
     Public Sub setPhoto(ByVal typ As String)
-        Form4.PictureBox1.Image = New Bitmap(IO.Path.Combine(My.Application.Info.DirectoryPath, "Photos", typ & ".png"))
+        Form4.PictureBox1.Image = New Bitmap(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Photos", typ & ".png"))
         Form4.PictureBox1.Invalidate()
     End Sub
 

@@ -1,0 +1,58 @@
+Imports System.Collections.Concurrent
+Imports System.Threading
+Imports Projector_Calibration_Pro
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' The program's default form instances (My.Forms) belong to the thread that made them, so every
+''' test runs its steps on this one UI thread, against one stand-in projector on the SDCP port.
+''' </summary>
+Public Module Ui
+    Private ReadOnly work As New BlockingCollection(Of Action)
+    Public Projector As ProjectorStandIn.Projector = New ProjectorStandIn.Projector(53484, "VPL-GTZ280")
+
+    Sub New()
+        Dim t As New Thread(Sub()
+                                For Each a As Action In work.GetConsumingEnumerable()
+                                    a()
+                                Next
+                            End Sub)
+        t.IsBackground = True
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+    End Sub
+
+    ''' <summary>Runs f on the UI thread, lets the windows handle their events, and returns f's result.</summary>
+    Public Function Run(Of T)(ByVal f As Func(Of T)) As T
+        Dim result As T
+        Dim err As Exception = Nothing
+        Dim done As New ManualResetEventSlim()
+        work.Add(Sub()
+                     Try
+                         result = f()
+                         Application.DoEvents()
+                     Catch ex As Exception
+                         err = ex
+                     End Try
+                     done.Set()
+                 End Sub)
+        done.Wait()
+        If err IsNot Nothing Then Throw New Exception(err.Message, err)
+        Return result
+    End Function
+
+    Public Sub Run(ByVal a As Action)
+        Run(Function()
+                a()
+                Return 0
+            End Function)
+    End Sub
+
+    ''' <summary>The program's main window, shown (its Load has run).</summary>
+    Public Function Main() As Form1
+        Dim f As Form1 = Projector_Calibration_Pro.My.MyProject.Forms.Form1
+        If Not f.Visible Then f.Show()
+        Return f
+    End Function
+End Module
