@@ -461,7 +461,7 @@ Partial Public Class Form1
                         command = "00 59 02 00 03"
                     ' The label is matched exactly as spelled here, so the caller must send the
                     ' same spelling.
-                    Case "Combinatin"
+                    Case "Combination"
                         command = "00 59 02 00 04"
                     Case "True Cinema"
                         command = "00 59 02 00 05"

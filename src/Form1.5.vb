@@ -372,6 +372,164 @@ Partial Public Class Form1
 
     End Sub
 
+    Private Sub ComboBox6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox6.SelectedIndexChanged
+
+        SDCPsendPJ(getSDCPcmd(GroupBox7.Text, ComboBox6.Text))
+    End Sub
+
+    Private Sub ComboBox8_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox8.SelectedIndexChanged
+
+        SDCPsendPJ(getSDCPcmd(GroupBox14.Text, ComboBox8.Text))
+    End Sub
+
+    Private Sub ComboBox13_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox13.SelectedIndexChanged
+
+        SDCPsendPJ(getSDCPcmd(Label29.Text, ComboBox13.Text))
+    End Sub
+
+    Private Sub ComboBox14_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox14.SelectedIndexChanged
+
+        SDCPsendPJ(getSDCPcmd(GroupBox18.Text, ComboBox14.Text))
+    End Sub
+
+    Private Sub ComboBox15_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox15.SelectedIndexChanged
+
+        SDCPsendPJ(getSDCPcmd(GroupBox19.Text, ComboBox15.Text))
+    End Sub
+
+    Private Sub ComboBox16_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox16.SelectedIndexChanged
+
+        SDCPsendPJ(getSDCPcmd(GroupBox20.Text, ComboBox16.Text))
+    End Sub
+
+    Private Sub ComboBox17_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox17.SelectedIndexChanged
+
+        SDCPsendPJ(getSDCPcmd(GroupBox21.Text, ComboBox17.Text))
+    End Sub
+
+    Private Sub ComboBox18_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox18.SelectedIndexChanged
+
+        SDCPsendPJ(getSDCPcmd(GroupBox22.Text, ComboBox18.Text))
+    End Sub
+
+    Private Sub ComboBox19_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox19.SelectedIndexChanged
+
+        SDCPsendPJ(getSDCPcmd(GroupBox23.Text, ComboBox19.Text))
+    End Sub
+
+    Private Sub ComboBox20_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox20.SelectedIndexChanged
+
+        SDCPsendPJ(getSDCPcmd(GroupBox24.Text, ComboBox20.Text))
+    End Sub
+
+    Private Sub ComboBox21_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox21.SelectedIndexChanged
+
+        SDCPsendPJ(getSDCPcmd(GroupBox25.Text, ComboBox21.Text))
+    End Sub
+
+    Private Sub ComboBox22_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox22.SelectedIndexChanged
+
+        SDCPsendPJ(getSDCPcmd(GroupBox26.Text, ComboBox22.Text))
+    End Sub
+
+    Private Sub ComboBox24_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox24.SelectedIndexChanged
+
+        SDCPsendPJ(getSDCPcmd(GroupBox3.Text, ComboBox24.Text))
+    End Sub
+
+    Private Sub ComboBox11_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox11.SelectedIndexChanged
+
+        ' The colour chosen decides which C-R / G-M pair the sliders show: 76, 78 or 7a.
+        Select Case ComboBox11.Text
+            Case "Red" : getColorSpace("76")
+            Case "Green" : getColorSpace("78")
+            Case "Blue" : getColorSpace("7a")
+        End Select
+    End Sub
+
+    Private Sub ComboBox12_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox12.SelectedIndexChanged
+
+        ' Each colour's hue, saturation and brightness start 3 items after the previous colour's.
+        Select Case ComboBox12.Text
+            Case "Red" : getColorCor("87")
+            Case "Yellow" : getColorCor("8a")
+            Case "Green" : getColorCor("8d")
+            Case "Cyan" : getColorCor("90")
+            Case "Blue" : getColorCor("93")
+            Case "Magenta" : getColorCor("96")
+        End Select
+    End Sub
+
+    Private Sub TrackBar12_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar12.Scroll
+
+        TextBox13.Text = TrackBar12.Value
+        SDCPsendPJ(getSDCPcmd("User Bias Red", cHex(TrackBar12.Value)))
+    End Sub
+
+    Private Sub TrackBar13_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar13.Scroll
+
+        TextBox14.Text = TrackBar13.Value
+        SDCPsendPJ(getSDCPcmd("User Bias Green", cHex(TrackBar13.Value)))
+    End Sub
+
+    Private Sub TrackBar14_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar14.Scroll
+
+        TextBox15.Text = TrackBar14.Value
+        SDCPsendPJ(getSDCPcmd("User Bias Blue", cHex(TrackBar14.Value)))
+    End Sub
+
+    Private Sub TrackBar15_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar15.Scroll
+
+        TextBox16.Text = TrackBar15.Value
+        SDCPsendPJ(getSDCPcmd("ColCor " & ComboBox12.Text & " Hue", cHex(TrackBar15.Value)))
+    End Sub
+
+    Private Sub TrackBar16_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar16.Scroll
+
+        TextBox17.Text = TrackBar16.Value
+        SDCPsendPJ(getSDCPcmd("ColCor " & ComboBox12.Text & " Saturation", cHex(TrackBar16.Value)))
+    End Sub
+
+    Private Sub TrackBar17_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar17.Scroll
+
+        TextBox18.Text = TrackBar17.Value
+        SDCPsendPJ(getSDCPcmd("ColCor " & ComboBox12.Text & " Brightness", cHex(TrackBar17.Value)))
+    End Sub
+
+    Private Sub TrackBar18_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar18.Scroll
+
+        TextBox19.Text = TrackBar18.Value
+        SDCPsendPJ(getSDCPcmd(GroupBox27.Text, cHex(TrackBar18.Value)))
+    End Sub
+
+    Private Sub TrackBar19_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar19.Scroll
+
+        TextBox20.Text = TrackBar19.Value
+        SDCPsendPJ(getSDCPcmd("CSC " & ComboBox11.Text & " C-R", cHex(TrackBar19.Value)))
+    End Sub
+
+    Private Sub TrackBar20_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar20.Scroll
+
+        TextBox21.Text = TrackBar20.Value
+        SDCPsendPJ(getSDCPcmd("CSC " & ComboBox11.Text & " G-M", cHex(TrackBar20.Value)))
+    End Sub
+
+    Private Sub RadioButton7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton7.CheckedChanged
+
+        ' Only the button that became checked sends, so one change sends one command.
+        If RadioButton7.Checked = True Then
+            SDCPsendPJ(getSDCPcmd(GroupBox16.Text, RadioButton7.Text))
+        End If
+    End Sub
+
+    Private Sub RadioButton8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton8.CheckedChanged
+
+        ' Only the button that became checked sends, so one change sends one command.
+        If RadioButton8.Checked = True Then
+            SDCPsendPJ(getSDCPcmd(GroupBox16.Text, RadioButton8.Text))
+        End If
+    End Sub
+
     'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

@@ -49,6 +49,12 @@ Public Module Ui
             End Function)
     End Sub
 
+    ''' <summary>Moves a slider as the user does: the value changes and Scroll is raised.</summary>
+    Public Sub Slide(ByVal bar As TrackBar, ByVal value As Integer)
+        bar.Value = value
+        GetType(TrackBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, New Object() {EventArgs.Empty})
+    End Sub
+
     ''' <summary>The program's main window, shown (its Load has run).</summary>
     Public Function Main() As Form1
         Dim f As Form1 = Projector_Calibration_Pro.My.MyProject.Forms.Form1
