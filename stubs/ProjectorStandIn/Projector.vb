@@ -20,9 +20,9 @@ Public Class Projector
 
     Public Sub New(ByVal port As Integer, ByVal model As String)
         ModelName = model
-        ' Start values that getAllStatus names: input Display Port1/HDMI1, gamma 2.2, pictures at 50.
+        ' Start values that getAllStatus names: input Display Port1/HDMI1, aspect Normal, gamma 2.2, pictures at 50.
         Dim start As Integer(,) = {{&H1, 2}, {&H10, 50}, {&H11, 50}, {&H12, 50}, {&H13, 50}, {&H14, 10},
-                                   {&H22, 4}, {&H57, 50}, {&H5F, 50}, {&H68, 30}, {&H69, 30}}
+                                   {&H20, 1}, {&H22, 4}, {&H57, 50}, {&H5F, 50}, {&H68, 30}, {&H69, 30}}
         For i As Integer = 0 To start.GetLength(0) - 1
             Items(start(i, 0)) = start(i, 1)
         Next
