@@ -150,6 +150,34 @@ Partial Public Class Form1
         TpDrow("GammaCk2")
     End Sub
 
+    Private Sub Checker1ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Checker1ToolStripMenuItem.Click
+        TpDrow("DrangeChecker1")
+    End Sub
+
+    Private Sub Checker2ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Checker2ToolStripMenuItem.Click
+        TpDrow("DrangeChecker2")
+    End Sub
+
+    Private Sub ContrastCheckerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContrastCheckerToolStripMenuItem.Click
+        TpDrow("CntCk")
+    End Sub
+
+    Private Sub BrghtnessCheckerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrghtnessCheckerToolStripMenuItem.Click
+        TpDrow("BrtCk")
+    End Sub
+
+    Private Sub SamplePhoto2ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SamplePhoto2ToolStripMenuItem.Click
+        TpDrow("sp2")
+    End Sub
+
+    Private Sub SamplePhoto3ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SamplePhoto3ToolStripMenuItem.Click
+        TpDrow("sp3")
+    End Sub
+
+    Private Sub SamplePhoto4ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SamplePhoto4ToolStripMenuItem.Click
+        TpDrow("sp4")
+    End Sub
+
     Private Sub SetInitialSettingOfCalibrationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetInitialSettingOfCalibrationToolStripMenuItem.Click
         Form21.Show()
 

@@ -212,15 +212,17 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Shows pattern typ in the pattern window: its Load draws it, or, when it is open already, it
-    ''' is drawn again.
+    ''' Shows pattern typ in the pattern window: its Load draws it, or, when it is open already, the
+    ''' sample photo or pattern is drawn again.
     ''' </summary>
     Public Sub TpDrow(ByVal typ As String)
         TpTyp = typ
-        If TpFlag = True Then
-            Form4.DrowDLL()
-        Else
+        If TpFlag = False Then
             Form4.Show()
+        ElseIf typ.StartsWith("sp") Then
+            setPhoto(typ)
+        Else
+            Form4.DrowDLL()
         End If
         TpFlag = True
     End Sub
@@ -243,10 +245,12 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Puts sample photo "sp1".."sp4" (Photos\sp1.png ..) into the pattern window.
+    ''' Draws sample photo "sp1".."sp4" (Photos\sp1.png ..) over the pattern window's bitmap.
     ''' </summary>
     Public Sub setPhoto(ByVal typ As String)
-        Form4.PictureBox1.Image = New Bitmap(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Photos", typ & ".png"))
+        Using photo As New Bitmap(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Photos", typ & ".png")), g As Graphics = Graphics.FromImage(Form4.PictureBox1.Image)
+            g.DrawImage(photo, 0, 0, Form4.PictureBox1.Image.Width, Form4.PictureBox1.Image.Height)
+        End Using
         Form4.PictureBox1.Invalidate()
     End Sub
 

@@ -312,6 +312,7 @@ Public Class Form10
             Case 2
                 Form1.WbCk(hdc, PictureBox1.Image.Size.Width, PictureBox1.Image.Size.Height, 0, 100, 100, 100, 100, 0, 0, 0)
         End Select
+        g.ReleaseHdc(hdc)
         g.Dispose()
         PictureBox1.Invalidate()
     End Sub
@@ -332,6 +333,7 @@ Public Class Form10
             Case 2
                 Form1.WbCk(hdc, PictureBox2.Image.Size.Width, PictureBox2.Image.Size.Height, 0, 100, 100, 100, 100, 0, 0, 0)
         End Select
+        g.ReleaseHdc(hdc)
         g.Dispose()
         PictureBox2.Invalidate()
     End Sub
@@ -348,6 +350,7 @@ Public Class Form10
             Case 2
                 Form1.WbCk(hdc, PictureBox3.Image.Size.Width, PictureBox3.Image.Size.Height, 0, 100, 100, 100, 100, 0, 0, 0)
         End Select
+        g.ReleaseHdc(hdc)
         g.Dispose()
         PictureBox3.Invalidate()
     End Sub
@@ -364,6 +367,7 @@ Public Class Form10
             Case 2
                 Form1.WbCk(hdc, PictureBox4.Image.Size.Width, PictureBox4.Image.Size.Height, 0, 100, 100, 100, 100, 0, 0, 0)
         End Select
+        g.ReleaseHdc(hdc)
         g.Dispose()
         PictureBox4.Invalidate()
     End Sub

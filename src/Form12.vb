@@ -264,6 +264,7 @@ Public Class Form12
                 ' BackColor.
                 Form1.WbCk(hdcImg, PictureBox1.Image.Size.Width, PictureBox1.Image.Size.Height, 0, 100, 100, 100, 100, 0, 0, 0)
         End Select
+        imgGraphics.ReleaseHdc(hdcImg)
         imgGraphics.Dispose()
         PictureBox1.Invalidate()
     End Sub

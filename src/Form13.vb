@@ -161,14 +161,15 @@ Public Class Form13
     End Sub
 
     ''' <summary>
-    ''' The bitmap must exist before Graphics.FromImage. Disposing g releases the device context
-    ''' taken by GetHdc, and Invalidate repaints the box with the new image.
+    ''' The bitmap must exist before Graphics.FromImage. ReleaseHdc gives back the device context
+    ''' taken by GetHdc before g is disposed, and Invalidate repaints the box with the new image.
     ''' </summary>
     Private Sub DrowDLL_P1()
         PictureBox1.Image = New Bitmap(PictureBox1.Width, PictureBox1.Height)
         Dim g As Graphics = Graphics.FromImage(PictureBox1.Image)
         Dim hdc As IntPtr = g.GetHdc
         Form1.MultiBurst(hdc, PictureBox1.Image.Size.Width, PictureBox1.Image.Size.Height, 148.5, 55.6875, 37.125, 18.56, 9.28, 128, 128, 128, 128, 80, 127, 127, 127)
+        g.ReleaseHdc(hdc)
         g.Dispose()
         PictureBox1.Invalidate()
     End Sub
@@ -178,6 +179,7 @@ Public Class Form13
         Dim g As Graphics = Graphics.FromImage(PictureBox2.Image)
         Dim hdc As IntPtr = g.GetHdc
         Form1.MultiBurst(hdc, PictureBox2.Image.Size.Width, PictureBox2.Image.Size.Height, 148.5, 55.6875, 37.125, 18.56, 9.28, 128, 128, 128, 128, 30, 30, 127, 127)
+        g.ReleaseHdc(hdc)
         g.Dispose()
         PictureBox2.Invalidate()
     End Sub
@@ -187,6 +189,7 @@ Public Class Form13
         Dim g As Graphics = Graphics.FromImage(PictureBox3.Image)
         Dim hdc As IntPtr = g.GetHdc
         Form1.MultiBurst(hdc, PictureBox3.Image.Size.Width, PictureBox3.Image.Size.Height, 148.5, 55.6875, 37.125, 18.56, 9.28, 128, 128, 128, 128, 200, 200, 127, 127)
+        g.ReleaseHdc(hdc)
         g.Dispose()
         PictureBox3.Invalidate()
     End Sub
@@ -199,6 +202,7 @@ Public Class Form13
         Dim g As Graphics = Graphics.FromImage(PictureBox4.Image)
         Dim hdc As IntPtr = g.GetHdc
         Form1.MultiBurst(hdc, PictureBox4.Image.Size.Width, PictureBox4.Image.Size.Height, 148.5, 55.6875, 37.125, 18.56, 9.28, 128, 128, 128, 128, 80, 127, 127, 127)
+        g.ReleaseHdc(hdc)
         g.Dispose()
         PictureBox4.Invalidate()
     End Sub

@@ -165,6 +165,7 @@ Public Class Form4
                 MsgBox("Invalid Testpattern")
         End Select
 
+        g.ReleaseHdc(ps)
         g.Dispose()
         ' Without this the picture box keeps showing the old bitmap contents until something else
         ' repaints it.

@@ -119,6 +119,7 @@ Public Class Form5
             Case Else
                 MsgBox("Invalid Testpattern")
         End Select
+        g.ReleaseHdc(hdc)
         g.Dispose()
         PictureBox1.Invalidate()
     End Sub
@@ -139,6 +140,7 @@ Public Class Form5
             Case Else
                 MsgBox("Invalid Testpattern")
         End Select
+        g.ReleaseHdc(hdc)
         g.Dispose()
         PictureBox2.Invalidate()
     End Sub

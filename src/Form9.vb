@@ -131,6 +131,7 @@ Public Class Form9
 
         Form1.GammaCk(HDC, Me.PictureBox1.Image.Size.Width, Me.PictureBox1.Image.Size.Height, 110, 10, 255, 0)
 
+        E.ReleaseHdc(HDC)
         E.Dispose()
         ' The bitmap was assigned before drawing into it, so a repaint is needed to show the
         ' pattern.
@@ -144,6 +145,7 @@ Public Class Form9
 
         Form1.GammaCk(HDC, Me.PictureBox2.Image.Size.Width, Me.PictureBox2.Image.Size.Height, 50, 10, 255, 0)
 
+        E.ReleaseHdc(HDC)
         E.Dispose()
         Me.PictureBox2.Invalidate()
     End Sub
@@ -155,6 +157,7 @@ Public Class Form9
 
         Form1.GammaCk(HDC, Me.PictureBox3.Image.Size.Width, Me.PictureBox3.Image.Size.Height, 128, 10, 140, 100)
 
+        E.ReleaseHdc(HDC)
         E.Dispose()
         Me.PictureBox3.Invalidate()
     End Sub
@@ -166,6 +169,7 @@ Public Class Form9
 
         Form1.GammaCk(HDC, Me.PictureBox4.Image.Size.Width, Me.PictureBox4.Image.Size.Height, 240, 10, 255, 0)
 
+        E.ReleaseHdc(HDC)
         E.Dispose()
         Me.PictureBox4.Invalidate()
     End Sub

@@ -37,7 +37,7 @@ Public Module Ui
                      End Try
                      done.Set()
                  End Sub)
-        done.Wait()
+        If Not done.Wait(60000) Then Throw New TimeoutException("the UI thread is held, by a message box perhaps")
         If err IsNot Nothing Then Throw New Exception(err.Message, err)
         Return result
     End Function
