@@ -156,24 +156,26 @@ Public Class Form5
     End Sub
     ''' <summary>
     ''' Each text box is written before the command is built, because getSDCPcmd reads the text box
-    ''' and not the argument. The text boxes then hold the last value sent, which Finish checks.
+    ''' and not the argument. The text boxes then hold the last value sent, which Finish checks. The
+    ''' setting is named as getSDCPcmd names it: "HDMI 1" and "Dynamic Range" give "HDMI1 Dynamic
+    ''' Range".
     ''' </summary>
     Private Sub setDrange(ByVal drange As String)
         If Label34.Visible Then
             TextBox1.Text = drange
-            Form1.SDCPsendPJ(Form1.getSDCPcmd(Label34.Text, TextBox1.Text))
+            Form1.SDCPsendPJ(Form1.getSDCPcmd(Label34.Text.Replace(" ", "") & " " & GroupBox36.Text, TextBox1.Text))
         End If
         If Label35.Visible Then
             TextBox2.Text = drange
-            Form1.SDCPsendPJ(Form1.getSDCPcmd(Label35.Text, TextBox2.Text))
+            Form1.SDCPsendPJ(Form1.getSDCPcmd(Label35.Text.Replace(" ", "") & " " & GroupBox36.Text, TextBox2.Text))
         End If
         If Label36.Visible Then
             TextBox3.Text = drange
-            Form1.SDCPsendPJ(Form1.getSDCPcmd(Label36.Text, TextBox3.Text))
+            Form1.SDCPsendPJ(Form1.getSDCPcmd(Label36.Text.Replace(" ", "") & " " & GroupBox36.Text, TextBox3.Text))
         End If
         If Label37.Visible Then
             TextBox4.Text = drange
-            Form1.SDCPsendPJ(Form1.getSDCPcmd(Label37.Text, TextBox4.Text))
+            Form1.SDCPsendPJ(Form1.getSDCPcmd(Label37.Text.Replace(" ", "") & " " & GroupBox36.Text, TextBox4.Text))
         End If
     End Sub
     ''' <summary>

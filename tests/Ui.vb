@@ -55,6 +55,21 @@ Public Module Ui
         GetType(TrackBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, New Object() {EventArgs.Empty})
     End Sub
 
+    ''' <summary>The program's default form instances (of the UI thread).</summary>
+    Friend Function Forms() As Projector_Calibration_Pro.My.MyProject.MyForms
+        Return Projector_Calibration_Pro.My.MyProject.Forms
+    End Function
+
+    ''' <summary>Starts the program's main window again against a projector of another model (the
+    ''' model flags of a window stay set once seen), and reads its status.</summary>
+    Public Function MainFor(ByVal model As String) As Form1
+        Projector.ModelName = model
+        Projector_Calibration_Pro.My.MyProject.Forms.Form1 = Nothing
+        Dim f As Form1 = Main()
+        f.ReconnectToolStripMenuItem.PerformClick()
+        Return f
+    End Function
+
     ''' <summary>The program's main window, shown (its Load has run).</summary>
     Public Function Main() As Form1
         Dim f As Form1 = Projector_Calibration_Pro.My.MyProject.Forms.Form1
