@@ -5,6 +5,7 @@ Public Class StatusTests
     <Fact>
     Public Sub ReconnectReadsModelInputAndSettingsFromTheProjector()
         Ui.Projector.Items(&H10) = 42
+        Ui.Projector.Items(&H22) = 4
         Run(Sub()
                 Dim f As Form1 = Ui.Main()
                 Assert.Equal("127.0.0.1", f.IpAdrLabel.Text)

@@ -55,6 +55,28 @@ Public Module Ui
         GetType(TrackBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, New Object() {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Runs a on the UI thread, closing each message box it shows; gives their texts.</summary>
+    Public Function Messages(ByVal a As Action) As List(Of String)
+        Dim texts As New List(Of String)
+        Run(Sub()
+                Dim closer As New System.Windows.Forms.Timer()
+                closer.Interval = 100
+                AddHandler closer.Tick, Sub()
+                                            For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name.Contains("MessageBox")).ToList()
+                                                texts.Add(String.Join(" ", box.Controls.Cast(Of Control).Select(Function(c) c.Text)) & box.Text)
+                                                box.Close()
+                                            Next
+                                        End Sub
+                closer.Start()
+                Try
+                    a()
+                Finally
+                    closer.Dispose()
+                End Try
+            End Sub)
+        Return texts
+    End Function
+
     ''' <summary>The program's default form instances (of the UI thread).</summary>
     Friend Function Forms() As Projector_Calibration_Pro.My.MyProject.MyForms
         Return Projector_Calibration_Pro.My.MyProject.Forms
