@@ -83,7 +83,7 @@ Partial Public Class Form1
                 ModelLabelBox.Items.Add("VPL-VW350ES")
                 vw350_flag = True
                 csc_wb_flag = False
-            ElseIf VPLName = "56 50 4C 2D 47 54 5a 31 00" And gtz1_flag = False Then
+            ElseIf VPLName = "56 50 4C 2D 47 54 5A 31 00" And gtz1_flag = False Then
                 '56 50 4C 2D 47 54 5a 31 00
                 'VPL-GTZ1
                 ModelLabelBox.Items.Add("VPL-GTZ1")
@@ -210,7 +210,6 @@ Partial Public Class Form1
                 '56 50 4C 2D 56 57 35 35 38
                 'VPL-VW558
                 ModelLabelBox.Items.Add("VPL-VW558")
-                hw48_flag = True
                 csc_wb_flag = True
             ElseIf SNEName = "56 50 4C 2D 56 5A 31 30 30 30" Then
                 '56 50 4C 2D 56 5A 31 30 30 30

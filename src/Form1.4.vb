@@ -410,7 +410,7 @@ Partial Public Class Form1
                 End Select
             End If
 
-            '*** Reality Creation ***************
+            '*** Motionflow / Motion Enhancer ***************
             ProgressVal = ProgressVal + 1
             ProgressBar1.Value = 100 * ProgressVal / ProgressMax
             SDCPsendPJ("02 0a 53 4f 4e 59 01 00 59 00")
@@ -428,7 +428,7 @@ Partial Public Class Form1
                     Case "01" : ComboBox6.Text = "Smooth High"
                     Case "02" : ComboBox6.Text = "Smooth Low"
                     Case "03" : ComboBox6.Text = "Impulse"
-                    Case "04" : ComboBox6.Text = "Combinatin"
+                    Case "04" : ComboBox6.Text = "Combination"
                     Case "05" : ComboBox6.Text = "True Cinema"
                 End Select
             End If

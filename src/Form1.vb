@@ -37,7 +37,7 @@ Partial Public Class Form1
     ''' wraps after 2^32 ms, about 49.7 days. Elapsed times measured across that point are only
     ''' right when taken as a wrapped difference.
     ''' </summary>
-    Public Declare Function timeGetTime Lib "winmm.dll" () As Long
+    Public Declare Function timeGetTime Lib "winmm.dll" () As UInteger
     Public Declare Sub DrangeChecker Lib "\cms.dll" (ByVal hdc As Integer, ByVal width As Integer, ByVal hight As Integer, ByVal lv1 As Integer, ByVal lv2 As Integer)
     Public Declare Sub CntBrt Lib "\cms.dll" (ByVal hdc As Integer, ByVal width As Integer, ByVal hight As Integer)
     Public Declare Sub BrtCk Lib "\cms.dll" (ByVal hdc As Integer, ByVal width As Integer, ByVal hight As Integer)

@@ -94,6 +94,7 @@ Public Class Form10
             ComboBox7.Items.Add("D75")
             ComboBox7.Items.Add("D65")
             ComboBox7.Items.Add("D55")
+            ComboBox7.Items.Add("Custom3")
             ComboBox7.Items.Add("Custom5")
         ElseIf Form1.csc_wb_flag = True Then
             'csc wb can use all command
@@ -301,6 +302,7 @@ Public Class Form10
     ''' </summary>
     Private Sub DrowDLL_P1(ByVal mode As Integer)
         ' Draws onto a fresh bitmap sized to the box and shown by it.
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
         PictureBox1.Image = New Bitmap(PictureBox1.Width, PictureBox1.Height)
         Dim g As Graphics = Graphics.FromImage(PictureBox1.Image)
         Dim hdc As IntPtr = g.GetHdc
@@ -318,6 +320,7 @@ Public Class Form10
     End Sub
 
     Private Sub DrowDLL_P2(ByVal mode As Integer)
+        If PictureBox2.Image IsNot Nothing Then PictureBox2.Image.Dispose()
         PictureBox2.Image = New Bitmap(PictureBox2.Width, PictureBox2.Height)
         Dim g As Graphics = Graphics.FromImage(PictureBox2.Image)
         Dim hdc As IntPtr = g.GetHdc
@@ -339,6 +342,7 @@ Public Class Form10
     End Sub
 
     Private Sub DrowDLL_P3(ByVal mode As Integer)
+        If PictureBox3.Image IsNot Nothing Then PictureBox3.Image.Dispose()
         PictureBox3.Image = New Bitmap(PictureBox3.Width, PictureBox3.Height)
         Dim g As Graphics = Graphics.FromImage(PictureBox3.Image)
         Dim hdc As IntPtr = g.GetHdc
@@ -356,6 +360,7 @@ Public Class Form10
     End Sub
 
     Private Sub DrowDLL_P4(ByVal mode As Integer)
+        If PictureBox4.Image IsNot Nothing Then PictureBox4.Image.Dispose()
         PictureBox4.Image = New Bitmap(PictureBox4.Width, PictureBox4.Height)
         Dim g As Graphics = Graphics.FromImage(PictureBox4.Image)
         Dim hdc As IntPtr = g.GetHdc

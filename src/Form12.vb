@@ -251,6 +251,7 @@ Public Class Form12
     Private Sub DrowDLL_P1(ByVal mode As Integer)
         ' A new Bitmap starts fully transparent, so in modes 0 and 1 the PictureBox BackColor is
         ' what shows through. 51 and 205 out of 255 are the 20% and 80% levels sent with TpLev.
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
         PictureBox1.Image = New Bitmap(PictureBox1.Width, PictureBox1.Height)
         Dim imgGraphics As Graphics = Graphics.FromImage(PictureBox1.Image)
         Dim hdcImg As IntPtr = imgGraphics.GetHdc

@@ -598,6 +598,9 @@ Public Class Form17
                 Label3.Location = New System.Drawing.Point(PictureBox1.Location.X + x1 - 30, PictureBox1.Location.Y + y1 - 70)
                 Label4.Location = New System.Drawing.Point(PictureBox2.Location.X + x1 - 30, PictureBox2.Location.Y + y1 - 70)
             End If
+            pAreaFrame.Dispose()
+            pAreaSelect.Dispose()
+            pGhost.Dispose()
         End If
 
     End Sub

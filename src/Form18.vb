@@ -149,6 +149,7 @@ Public Class Form18
                 e.Graphics.DrawLine(pn, kx - ka, ky - nr * o, kx + ka, ky - nr * o)
             End If
         Next
+        pn.Dispose()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

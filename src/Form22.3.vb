@@ -7,10 +7,10 @@ Partial Class Form22
         ' 800 and paint_limit 512, the margin is 100 per side, so XSize = 800 - 200 = 600.
         XSize = PictureBox2.Width - 2 * CInt(paint_limit / 4096 * PictureBox2.Width)
         YSize = PictureBox2.Height - 2 * CInt(paint_limit / 4096 * PictureBox2.Height)
-        ' The bias is scaled from XSize, not from the box width, so it is smaller than the margin
-        ' removed above. With the same numbers it is 512/4096*600 = 75.
-        Init_Bias_x = CInt(paint_limit / 4096 * XSize)
-        Init_Bias_y = CInt(paint_limit / 4096 * YSize)
+        ' The bias is the same margin, so the grid sits centred in the box. With the same numbers
+        ' it is 100.
+        Init_Bias_x = CInt(paint_limit / 4096 * PictureBox2.Width)
+        Init_Bias_y = CInt(paint_limit / 4096 * PictureBox2.Height)
         ' XSize, YSize and the biases must be set before this call, because every grid point is
         ' computed from them.
         Call New_Load_Command()

@@ -12,8 +12,8 @@ Public Class Form4
                 MaximumSize = New Size(1928, 1088)
                 PictureBox1.Size = New Size(1928, 1088)
                 ' A bitmap is only created when none exists, so a later load keeps the existing
-                ' bitmap and its size. Only the 1080p and 720p cases create one, and DrowDLL draws
-                ' into PictureBox1.Image.
+                ' bitmap and its size. An unknown resolution gets one of the box's own size, and
+                ' DrowDLL draws into PictureBox1.Image.
                 If PictureBox1.Image Is Nothing Then
                     PictureBox1.Image = New Bitmap(1928, 1088)
                 End If
@@ -25,6 +25,9 @@ Public Class Form4
                 End If
             Case Else
                 MsgBox("Invalid Test Pattern Resolution")
+                If PictureBox1.Image Is Nothing Then
+                    PictureBox1.Image = New Bitmap(PictureBox1.Width, PictureBox1.Height)
+                End If
         End Select
 
         ' Flat patterns only set the back colour. Every type not listed here is drawn into the
@@ -242,6 +245,7 @@ Public Class Form4
                 e.Graphics.DrawLine(PaintPen, xPoint - crossSize, yPoint - crossSpace * m, xPoint + crossSize, yPoint - crossSpace * m)
             End If
         Next
+        PaintPen.Dispose()
     End Sub
 
 

@@ -97,6 +97,8 @@ Public Class Form6
             e.Graphics.DrawLine(myPen, 0, posiW, w, posiW)
             e.Graphics.DrawLine(myPen, posiW, 0, posiW, h)
         Next
+        myPen.Dispose()
+        myPen2.Dispose()
     End Sub
 
     Private Sub drawGam(ByVal col As String, ByVal e As System.Windows.Forms.PaintEventArgs)
@@ -114,6 +116,7 @@ Public Class Form6
         Gamma_Paint(col)
 
         e.Graphics.DrawLines(myPen, ps_curve)
+        myPen.Dispose()
     End Sub
 
 
@@ -150,6 +153,7 @@ Public Class Form6
         Else
             ' nothing
         End If
+        myPen.Dispose()
     End Sub
 
     ''' <summary>
@@ -612,7 +616,8 @@ Public Class Form6
     End Sub
 
     ''' <summary>
-    ''' Up lowers pixel Y by s_y, raising the output. Transmit runs here, before KeyDown repaints.
+    ''' Up lowers pixel Y by s_y, raising the output. Transmit runs after a repaint has copied the edit
+    ''' into the channel arrays.
     ''' </summary>
     Private Sub setDrawGam_key(ByVal e As System.Windows.Forms.KeyEventArgs)
         Dim I_gam As Integer
@@ -653,6 +658,7 @@ Public Class Form6
 
         End If
         If Form16.CheckBox2.Checked Then
+            PictureBox1.Refresh()
             Transmit()
         End If
     End Sub
@@ -1021,13 +1027,14 @@ Public Class Form6
 
     ''' <summary>
     ''' Reply values start at character 102, five characters "HH LL" every six; "03 FF" gives 3 *
-    ''' 256 + 255 = 1023. A reply shorter than 203 characters yields zeros in rData(0) to rData(15).
+    ''' 256 + 255 = 1023. A reply shorter than 203 characters yields zeros in block j, rData(16j) to
+    ''' rData(16j + 15).
     ''' </summary>
     Private Sub getGamData(ByVal j As Integer)
         Dim exeCama(16) As String
         If Form1.sdcpGetData.Length < 203 Then
             For i = 0 To 15
-                rData(i) = 0
+                rData(j * 16 + i) = 0
             Next
         Else
             For i = 0 To 15
@@ -1148,6 +1155,7 @@ Public Class Form6
             PictureBox1.Refresh()
             Transmit()
         Catch ex As Exception
+            sr.Close()
             MsgBox("Invalid GCMS file", MsgBoxStyle.OkOnly, Nothing)
             Form16.ProgressBar1.Value = 0
         End Try

@@ -176,4 +176,28 @@ Public Class CalibrationTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub AGammaPointMovedByKeySendsTheCurveShown()
+        Run(Sub()
+                Assert.True(Ui.Main().connectCk())
+                Ui.Main().GamControlEn = True
+                Dim g As Form16 = Ui.Forms().Form16
+                g.Show()
+                g.ComboBox1.Text = "2.2"
+                g.RadioButton3.Checked = True
+                g.CheckBox2.Checked = True
+                Dim w As Form6 = Ui.Forms().Form6
+                w.Show()
+                Try
+                    Dim key As Reflection.MethodInfo = GetType(Form).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                    key.Invoke(w, New Object() {New KeyEventArgs(Keys.Right)})
+                    key.Invoke(w, New Object() {New KeyEventArgs(Keys.Up)})
+                    Assert.Equal(CInt((1 - w.Y_gam_R(1) / w.PictureBox1.Height) * 1023), Ui.Projector.GammaTable(4, 0)(1))
+                Finally
+                    w.Close()
+                    Ui.Main().GamControlEn = False
+                End Try
+            End Sub)
+    End Sub
+
 End Class

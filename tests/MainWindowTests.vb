@@ -6,9 +6,11 @@ Public Class MainWindowTests
     Public Sub ComboAndSliderChangesReachTheProjectorAndReadBack()
         Ui.Projector.Items(&H25) = 0
         Ui.Projector.Items(&H74) = 0
+        Ui.Projector.Items(&H59) = 4
         Run(Sub()
                 Dim f As Form1 = Ui.Main()
                 f.ReconnectToolStripMenuItem.PerformClick()
+                Assert.Equal("Combination", f.ComboBox6.Text)
                 f.ComboBox8.Text = "Middle"
                 Ui.Slide(f.TrackBar18, -5)
                 f.TrackBar18.Value = 0

@@ -27,6 +27,21 @@ Public Class PatternTests
     End Sub
 
     <Fact>
+    Public Sub AnUnknownResolutionIsReportedAndThePatternIsStillDrawn()
+        Dim f As Form1 = Run(Function() Ui.Main())
+        Run(Sub() f.ListBox1.Items(13) = "4K")
+        Try
+            Assert.Single(Ui.Messages(Sub() f.TpDrow("ColorBar")))
+            Run(Sub() Assert.NotNull(Pattern().PictureBox1.Image))
+        Finally
+            Run(Sub()
+                    f.ListBox1.Items(13) = "1080p"
+                    Pattern().Close()
+                End Sub)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub FlatLevelsAndSamplePhotosFillThePatternWindow()
         Run(Sub()
                 Dim f As Form1 = Ui.Main()

@@ -67,6 +67,7 @@ Public Class StatusTests
     <InlineData("VPL-GT100", False, True, False)>
     <InlineData("VPL-VW1100ES", False, False, False)>
     <InlineData("VPL-VW500ES", False, False, True)>
+    <InlineData("VPL-GTZ1", False, False, True)>
     Public Sub ModelNameDecidesTheModelFamily(ByVal model As String, ByVal gtl As Boolean, ByVal phoenix As Boolean, ByVal val As Boolean)
         Ui.Projector.ModelName = model
         Try
@@ -75,10 +76,30 @@ Public Class StatusTests
                         f.IpAdrLabel.Text = "127.0.0.1"
                         Assert.True(f.connectCk())
                         Assert.Equal(model, f.getModelName())
+                        Assert.Contains(model, f.ModelLabelBox.Items.Cast(Of String)())
                         f.ModelLabelBox.Text = model
                         Assert.Equal(gtl, f.GTLType())
                         Assert.Equal(phoenix, f.PhoenixType())
                         Assert.Equal(val, f.ValType())
+                    End Using
+                End Sub)
+        Finally
+            Ui.Projector.ModelName = "VPL-GTZ280"
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EachModelSeenIsListedUnderItsOwnName()
+        Try
+            Run(Sub()
+                    Using f As New Form1()
+                        f.IpAdrLabel.Text = "127.0.0.1"
+                        For Each model As String In {"VPL-VW558", "VPL-HW48"}
+                            Ui.Projector.ModelName = model
+                            Assert.True(f.connectCk())
+                            f.getModelName()
+                        Next
+                        Assert.Equal({"VPL-VW558", "VPL-HW48"}, f.ModelLabelBox.Items.Cast(Of String)())
                     End Using
                 End Sub)
         Finally
