@@ -3,7 +3,6 @@ Public Class Form23
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim sg1, sg2, s_len1 As String
 
-        Dim SDCP_chech_sum As String
         sg1 = "02 0a 53 4f 4e 59"
         s_len1 = "70 00"
         ' In VB an empty string equals Nothing, so an empty box also stops here.
@@ -12,34 +11,32 @@ Public Class Form23
             Exit Sub
         Else
 
-            Dim StrTestValue As String = TextBox1.Text
-            Dim intTest As Integer = StrTestValue.Length
+            Dim calibratorName As String = TextBox1.Text
+            Dim nameLength As Integer = calibratorName.Length
 
 
             ' The name-length field is the character count plus 3, and the packet length adds 9
             ' more; for "ABC" these are "06" and "0C".
-            Dim C_len As String = DecToHex(intTest + 3)
-            Dim Pg_len As String = DecToHex(intTest + 3 + 9)
+            Dim C_len As String = DecToHex(nameLength + 3)
+            Dim Pg_len As String = DecToHex(nameLength + 3 + 9)
 
-            Dim firstTestString As String = StrTestValue
-            Dim Chars1(intTest - 1), Chars2(intTest - 1) As String
+            Dim Chars1(nameLength - 1), charsHex(nameLength - 1) As String
 
-            For intCounter = 0 To intTest - 1
-                Chars1(intCounter) = firstTestString.Substring(intCounter, 1)
-                Chars2(intCounter) = DecToHex_str(Asc(Chars1(intCounter)))
+            For intCounter = 0 To nameLength - 1
+                Chars1(intCounter) = calibratorName.Substring(intCounter, 1)
+                charsHex(intCounter) = DecToHex_str(Asc(Chars1(intCounter)))
             Next
 
-            Dim iii As String = ""
-            For i As Integer = 0 To intTest - 1
-                iii = iii + Chars2(i) & " "
+            Dim nameHex As String = ""
+            For i As Integer = 0 To nameLength - 1
+                nameHex = nameHex + charsHex(i) & " "
             Next
 
-            sg2 = "00 " + Pg_len + " 01 00 00 " & C_len & " 00 62 " & iii & "00"
+            sg2 = "00 " + Pg_len + " 01 00 00 " & C_len & " 00 62 " & nameHex & "00"
             ' The checksum is computed over sg2 here and must exist before Form22.SDCP_chech_sum
             ' is put into the frame.
             Form22.SDCP_Check_Sum_simplicity_variable(sg2)
 
-            SDCP_chech_sum = Form22.SDCP_chech_sum
             Form1.SDCPsendPJ(sg1 & " 00 " & s_len1 & " " & Pg_len & " AB " & sg2 & " " & Form22.SDCP_chech_sum & " BA")
         End If
     End Sub
@@ -47,36 +44,33 @@ Public Class Form23
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim sg1, sg2, s_len1 As String
 
-        Dim SDCP_chech_sum As String
         sg1 = "02 0a 53 4f 4e 59"
         s_len1 = "70 00"
 
         ' An empty name makes both loops run zero times, so the frame carries lengths "03" and
         ' "0C" and no name bytes.
-        Dim StrTestValue As String = ""
-        Dim intTest As Integer = StrTestValue.Length
+        Dim calibratorName As String = ""
+        Dim nameLength As Integer = calibratorName.Length
 
 
-        Dim C_len As String = DecToHex(intTest + 3)
-        Dim Pg_len As String = DecToHex(intTest + 3 + 9)
+        Dim C_len As String = DecToHex(nameLength + 3)
+        Dim Pg_len As String = DecToHex(nameLength + 3 + 9)
 
-        Dim firstTestString As String = StrTestValue
-        Dim Chars1(intTest - 1), Chars2(intTest - 1) As String
+        Dim Chars1(nameLength - 1), charsHex(nameLength - 1) As String
 
-        For intCounter = 0 To intTest - 1
-            Chars1(intCounter) = firstTestString.Substring(intCounter, 1)
-            Chars2(intCounter) = DecToHex_str(Asc(Chars1(intCounter)))
+        For intCounter = 0 To nameLength - 1
+            Chars1(intCounter) = calibratorName.Substring(intCounter, 1)
+            charsHex(intCounter) = DecToHex_str(Asc(Chars1(intCounter)))
         Next
 
-        Dim iii As String = ""
-        For i As Integer = 0 To intTest - 1
-            iii = iii + Chars2(i) & " "
+        Dim nameHex As String = ""
+        For i As Integer = 0 To nameLength - 1
+            nameHex = nameHex + charsHex(i) & " "
         Next
 
-        sg2 = "00 " + Pg_len + " 01 00 00 " & C_len & " 00 62 " & iii & "00"
+        sg2 = "00 " + Pg_len + " 01 00 00 " & C_len & " 00 62 " & nameHex & "00"
         Form22.SDCP_Check_Sum_simplicity_variable(sg2)
 
-        SDCP_chech_sum = Form22.SDCP_chech_sum
         Form1.SDCPsendPJ(sg1 & " 00 " & s_len1 & " " & Pg_len & " AB " & sg2 & " " & Form22.SDCP_chech_sum & " BA")
     End Sub
 

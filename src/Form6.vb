@@ -667,18 +667,15 @@ Public Class Form6
     ''' Input is hex bytes separated by single spaces: "A5 01 00" has length 8, giving (8 + 1) / 3 =
     ''' 3 bytes. The XOR covers every byte but the first, so the leading A5 is left out.
     ''' </summary>
-    Private Sub SDCP_Check_Sum(ByVal Comand As String)
+    Private Sub SDCP_Check_Sum(ByVal Command As String)
         Dim hexCommand As String
         Dim sum As Integer = 0
         Dim hexLength As Integer
         Dim i As Integer
         Dim H_len As Integer
-        Dim Command As String
-
-        Command = Comand
 
         hexCommand = Command.Trim
-        hexLength = hexCommand.Length.ToString
+        hexLength = hexCommand.Length
         H_len = (hexLength + 1) / 3
         Dim byteCommand(H_len - 1) As Byte
         For i = 1 To H_len - 1
@@ -691,7 +688,7 @@ Public Class Form6
         ' are the checksum byte; bytes 01 02 03 give "00".
         SDCP_chech_sum = DecToHex(sum)
 
-        SDCP_chech_sum = SDCP_chech_sum.Substring(SDCP_chech_sum.Length.ToString - 2, 2)
+        SDCP_chech_sum = SDCP_chech_sum.Substring(SDCP_chech_sum.Length - 2, 2)
 
     End Sub
 
