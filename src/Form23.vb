@@ -124,21 +124,21 @@ Public Class Form23
 
         Dim GetData As String = Form1.sdcpGetData
         TextBox1.Text = ""
-        Dim db As Integer
-        Dim DB_Len As Integer = GetData.Length
+        Dim charCode As Integer
+        Dim replyLength As Integer = GetData.Length
         ' The reply is text like "XX XX XX", three characters per byte except the last, so 8
         ' characters give 3 bytes.
-        Dim ll1 As Integer = (DB_Len + 1) / 3
+        Dim byteCount As Integer = (replyLength + 1) / 3
 
-        Dim ff1(ll1) As Double
+        Dim byteValues(byteCount) As Double
 
         ' More than 65 characters means at least 23 bytes; the name is read from byte 19 onward
         ' and the last three bytes are skipped.
-        If DB_Len > 65 Then
-            For i As Integer = 0 To (ll1 - 1 - 33 - 3 + 14)
-                ff1(i) = "&H" + (GetData.Substring((i + 19) * 3, 2))
-                db = Int32.Parse(ff1(i))
-                TextBox1.Text = TextBox1.Text + Chr(db)
+        If replyLength > 65 Then
+            For i As Integer = 0 To (byteCount - 1 - 33 - 3 + 14)
+                byteValues(i) = "&H" + (GetData.Substring((i + 19) * 3, 2))
+                charCode = Int32.Parse(byteValues(i))
+                TextBox1.Text = TextBox1.Text + Chr(charCode)
             Next
         Else
             MessageBox.Show("You don't type calibrated name")

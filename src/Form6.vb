@@ -60,13 +60,11 @@ Public Class Form6
     ''' </summary>
     Sub Draw_GAMMA_Init()
         Dim w, h As Integer
-        Dim n As Integer
         w = PictureBox1.Width
         h = PictureBox1.Height
-        n = Point_num
 
 
-        For i = 0 To n
+        For i = 0 To Point_num
             ' X_gam is set only here; every routine takes pixel X from it.
             X_gam(i) = w / Point_num_d * i
             Y_gam(i) = h - i / Point_num_d * h
@@ -458,7 +456,7 @@ Public Class Form6
     ''' cannot cross them.
     ''' </summary>
     Private Sub setY_gam(ByVal i As Integer, ByVal y As Integer)
-        If i <= 0 Or i >= 63 Then
+        If i <= 0 Or i >= Point_num Then
             Return
         End If
 
@@ -932,7 +930,7 @@ Public Class Form6
     Sub Receive()
         Dim ctable As String
         Dim posi_add() As String = {"00 00", "00 10", "00 20", "00 30"}
-        Dim exeCama As String
+        Dim shownColor As String
         If Form1.demoMode = False Then
             getGamSDCP()
 
@@ -962,18 +960,18 @@ Public Class Form6
                 If ctable = "07" And Form1.gamDebug Then
                     Form1.getDeviceStatus()
                     If Form1.ModelLabelBox.Text = "VPL-VW300ES" Then
-                        exeCama = "ALL"
-                        gamClone(exeCama)
-                        Form16.ComboBox2.Text = exeCama
+                        shownColor = "ALL"
+                        gamClone(shownColor)
+                        Form16.ComboBox2.Text = shownColor
                         PictureBox1.Refresh()
                         Gamma_Exception(ctable)
                     End If
                 End If
 
                 ' Leaves Red selected and loaded into Y_gam.
-                exeCama = "Red"
-                gamClone(exeCama)
-                Form16.ComboBox2.Text = exeCama
+                shownColor = "Red"
+                gamClone(shownColor)
+                Form16.ComboBox2.Text = shownColor
                 PictureBox1.Refresh()
             End If
             Form16.ProgressBar1.Value = 0
@@ -1028,15 +1026,15 @@ Public Class Form6
     ''' rData(16j + 15).
     ''' </summary>
     Private Sub getGamData(ByVal j As Integer)
-        Dim exeCama(16) As String
+        Dim valuePairs(16) As String
         If Form1.sdcpGetData.Length < 203 Then
             For i = 0 To 15
                 rData(j * 16 + i) = 0
             Next
         Else
             For i = 0 To 15
-                exeCama(i) = Form1.sdcpGetData.Substring(102 + i * 6, 5)
-                rData(j * 16 + i) = CLng("&H" & exeCama(i).Substring(0, 2)) * 256 + CLng("&H" & exeCama(i).Substring(3, 2))
+                valuePairs(i) = Form1.sdcpGetData.Substring(102 + i * 6, 5)
+                rData(j * 16 + i) = CLng("&H" & valuePairs(i).Substring(0, 2)) * 256 + CLng("&H" & valuePairs(i).Substring(3, 2))
             Next
         End If
 
