@@ -396,6 +396,9 @@ Partial Public Class Form1
             RecData = getDataLength2()
             ' Only ValType models and VPL-GT100 have a mapping here. Other models read the reply
             ' and discard it.
+            ' The reply is shown in the Motionflow box without being sent back as a Motionflow set;
+            ' item 59 below then shows the projector's Motionflow there.
+            RemoveHandler ComboBox6.SelectedIndexChanged, AddressOf ComboBox6_SelectedIndexChanged
             If ValType() = True Then
                 Select Case RecData
                     Case "00" : ComboBox6.Text = "Off"
@@ -409,6 +412,7 @@ Partial Public Class Form1
                     Case "03" : ComboBox6.Text = "Mode 3"
                 End Select
             End If
+            AddHandler ComboBox6.SelectedIndexChanged, AddressOf ComboBox6_SelectedIndexChanged
 
             '*** Motionflow / Motion Enhancer ***************
             ProgressVal = ProgressVal + 1

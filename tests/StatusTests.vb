@@ -108,6 +108,25 @@ Public Class StatusTests
     End Sub
 
     <Fact>
+    Public Sub ReconnectOnAValTypeModelKeepsTheProjectorsMotionflow()
+        Ui.Projector.ModelName = "VPL-VW558"
+        Ui.Projector.Items(&H58) = 0
+        Ui.Projector.Items(&H59) = 4
+        Try
+            Run(Sub()
+                    Using f As New Form1()
+                        f.IpAdrLabel.Text = "127.0.0.1"
+                        f.ReconnectToolStripMenuItem.PerformClick()
+                        Assert.Equal("Combination", f.ComboBox6.Text)
+                    End Using
+                End Sub)
+            Assert.Equal(4, Ui.Projector.Items(&H59))
+        Finally
+            Ui.Projector.ModelName = "VPL-GTZ280"
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SettingsFileIsReadAtStartAndWrittenBack()
         Dim original As String = Form1.SettingFile
         Dim copy As String = IO.Path.GetTempFileName()
